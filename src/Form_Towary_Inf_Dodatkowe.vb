@@ -127,6 +127,35 @@ Public Class Form_Towary_Inf_Dodatkowe
         Button_Zapisz.Enabled = False
     End Sub
 
+    ' Writes every row marked as edited to CDN.Towary_JK under its product code: the product's row
+    ' is updated, or inserted when it has none yet.
+    Sub Zaspisz_zmiany()
+        Dim pola() As String = {"GW", "NW", "KARTON_ILOSC_DUZY", "KARTON_ILOSC_MALY", "ROZMIAR", "OBJ_POD_BIUSTEM", "PLEC", _
+                                "DZIANINA", "KRAJ_POCHODZENIA", "SKLAD_DZIANINY", "OPAK_JEDNOSTKOWE", "KARTON_H", "KARTON_W", _
+                                "KARTON_D", "KARTON_OBJ_M3", "KARTON_TARA", "OPIS_NALEPKA"}
+        Dim zmien As String = "UPDATE CDN.Towary_JK SET " & String.Join(", ", pola.Select(Function(pole) pole & " = @" & pole)) & _
+                              " WHERE KOD_TOWARU = @KOD_TOWARU"
+        Dim dodaj As String = "INSERT INTO CDN.Towary_JK (KOD_TOWARU, " & String.Join(", ", pola) & _
+                              ") VALUES (@KOD_TOWARU, @" & String.Join(", @", pola) & ")"
+        Using con As Npgsql.NpgsqlConnection = JK_Polaczenie()
+            For Each wiersz As DataGridViewRow In DGV_Glowny.Rows
+                If wiersz.Tag = True Then
+                    Dim dane As DataRowView = wiersz.DataBoundItem
+                    Using polecenie As New Npgsql.NpgsqlCommand(zmien, con)
+                        polecenie.Parameters.AddWithValue("KOD_TOWARU", dane("twr_kod"))
+                        For Each pole As String In pola
+                            polecenie.Parameters.AddWithValue(pole, dane(pole))
+                        Next
+                        If polecenie.ExecuteNonQuery() = 0 Then
+                            polecenie.CommandText = dodaj
+                            polecenie.ExecuteNonQuery()
+                        End If
+                    End Using
+                End If
+            Next
+        End Using
+    End Sub
+
     Private Sub Button_Odswiez_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Odswiez.Click
         JK_Progres_Pokaz(Me, JK_Progres)
         ' Nodes are cleared first so the refill does not duplicate groups.
