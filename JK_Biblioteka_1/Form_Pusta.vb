@@ -26,4 +26,9 @@ Public Class Form_Pusta
         Me.ResumeLayout(False)
     End Sub
 
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then Dodaj_Do_Siatek(Me)
+        MyBase.OnLoad(e)
+    End Sub
+
 End Class
