@@ -24,8 +24,8 @@ Public Module Form_Komunikat_Module
 
     Private Function Przycisk(ByVal okno As Form, ByVal tekst As String, ByVal ikona As String, ByVal wynik As DialogResult, ByVal x As Integer) As Button
         Dim nowy As New Button With {.Text = tekst, .Image = Obraz(ikona), .DialogResult = wynik, .Location = New Point(x, 108), _
-                                         .Size = New Size(92, 30), .TextImageRelation = TextImageRelation.ImageBeforeText, _
-                                         .Visible = tekst <> "" Or ikona <> ""}
+                                     .Size = New Size(92, 30), .TextImageRelation = TextImageRelation.ImageBeforeText, _
+                                     .Visible = tekst <> "" Or ikona <> ""}
         okno.Controls.Add(nowy)
         Return nowy
     End Function
