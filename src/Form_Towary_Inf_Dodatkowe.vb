@@ -25,7 +25,14 @@ Public Class Form_Towary_Inf_Dodatkowe
     End Sub
 
     Private Sub Button_Zamknij_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Zamknij.Click
-        End
+        Me.Close()
+    End Sub
+
+    Private Sub Form_Towary_Inf_Dodatkowe_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Unsaved edits are offered for saving, as when another group is selected.
+        If Button_Zapisz.Enabled = True AndAlso Komunikat("Czerwone", "ICO_Pytanie", "Uwaga", "Istnieją nie zapisane dane!||Czy zapisać zmiany?", "Tak", "ICO_Zapisz", "Nie", "ICO_Zamknij") = Windows.Forms.DialogResult.OK Then
+            Zaspisz_zmiany()
+        End If
     End Sub
 
     Private Sub TreeView_Grupy_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView_Grupy.AfterSelect

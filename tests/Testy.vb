@@ -75,6 +75,14 @@ Public Class Testy
             Assert.True(program.HasExited)
             Assert.Equal(0, program.ExitCode)
         End Using
+        ' Zamknij with unsaved edits offers to save them first.
+        okno.Show()
+        Wybierz("5")
+        Wpisz(0, "DGV_Glowny_GW", "7")
+        odpowiedz = 1
+        przycisk.PerformClick()
+        Assert.Equal({"Uwaga|Istnieją nie zapisane dane!" & vbCrLf & "Czy zapisać zmiany?|2"}, komunikaty)
+        Assert.Equal(7.0, Zapisane("USL-001", "GW"))
     End Sub
 
     <Fact>
