@@ -7,7 +7,7 @@ Imports System.ComponentModel
 Public Class Form_Towary_Inf_Dodatkowe
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form_Towary_Inf_Dodatkowe_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Towary - informacje dodatkowe [ver." & My.Application.Info.Version.ToString & "]"
         Me.Refresh()
     End Sub
