@@ -42,12 +42,12 @@ Public Class Form_Towary_Inf_Dodatkowe
 
     End Sub
 
-    Sub Wczytaj_Dane(ByVal pom As String)
+    Sub Wczytaj_Dane(ByVal numer_grupy As String)
 
         JK_Progres_Pokaz(Me, JK_Progres)
 
-        Dim select_1 As String
-        Dim COUNT_VAL2 As String = "CDN.Towary_JK.GW, " & _
+        Dim zrodlo As String
+        Dim kolumny As String = "CDN.Towary_JK.GW, " & _
                        "CDN.Towary_JK.NW, " & _
                        "CDN.Towary_JK.KARTON_ILOSC_DUZY, " & _
                        "CDN.Towary_JK.KARTON_ILOSC_MALY, " & _
@@ -57,7 +57,7 @@ Public Class Form_Towary_Inf_Dodatkowe
                        "CDN.Towary_JK.DZIANINA," & _
                        "CDN.Towary_JK.KRAJ_POCHODZENIA, "
 
-        COUNT_VAL2 = COUNT_VAL2 & _
+        kolumny = kolumny & _
                     "CDN.Towary_JK.SKLAD_DZIANINY, " & _
                     "CDN.Towary_JK.OPAK_JEDNOSTKOWE, " & _
                     "CDN.Towary_JK.KARTON_H, " & _
@@ -69,14 +69,14 @@ Public Class Form_Towary_Inf_Dodatkowe
 
         ' The right outer join keeps every product of the group, including those with no Towary_JK
         ' row yet; their extra fields come back empty.
-        select_1 = "CDN.Towary_JK RIGHT OUTER JOIN CDN.Towary ON CDN.Towary_JK.KOD_TOWARU = CDN.Towary.Twr_Kod"
+        zrodlo = "CDN.Towary_JK RIGHT OUTER JOIN CDN.Towary ON CDN.Towary_JK.KOD_TOWARU = CDN.Towary.Twr_Kod"
 
         ' Only the designer columns are shown, matched by DataPropertyName.
         DGV_Glowny.AutoGenerateColumns = False
 
-        DGV_Glowny.DataSource = Tabela_Select(COUNT_VAL2, _
-                                              select_1, _
-                                              "CDN.Towary.Twr_TwGGIDNumer=" & pom, _
+        DGV_Glowny.DataSource = Tabela_Select(kolumny, _
+                                              zrodlo, _
+                                              "CDN.Towary.Twr_TwGGIDNumer=" & numer_grupy, _
                                               "CDN.Towary.Twr_Kod", _
                                               False)
 
