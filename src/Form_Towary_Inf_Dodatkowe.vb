@@ -31,7 +31,7 @@ Public Class Form_Towary_Inf_Dodatkowe
     Private Sub Form_Towary_Inf_Dodatkowe_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Unsaved edits are offered for saving, as when another group is selected.
         If Button_Zapisz.Enabled = True AndAlso Komunikat("Czerwone", "ICO_Pytanie", "Uwaga", "Istnieją nie zapisane dane!||Czy zapisać zmiany?", "Tak", "ICO_Zapisz", "Nie", "ICO_Zamknij") = Windows.Forms.DialogResult.OK Then
-            Zaspisz_zmiany()
+            Zapisz_zmiany()
         End If
     End Sub
 
@@ -90,7 +90,7 @@ Public Class Form_Towary_Inf_Dodatkowe
         ' is disabled either way.
         If Button_Zapisz.Enabled = True Then
             If Komunikat("Czerwone", "ICO_Pytanie", "Uwaga", "Istnieją nie zapisane dane!||Czy zapisać zmiany?", "Tak", "ICO_Zapisz", "Nie", "ICO_Zamknij") = Windows.Forms.DialogResult.OK Then
-                Zaspisz_zmiany()
+                Zapisz_zmiany()
             End If
             Button_Zapisz.Enabled = False
         End If
@@ -130,13 +130,13 @@ Public Class Form_Towary_Inf_Dodatkowe
     End Sub
 
     Private Sub Button_Zapisz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Zapisz.Click
-        Zaspisz_zmiany()
+        Zapisz_zmiany()
         Button_Zapisz.Enabled = False
     End Sub
 
     ' Writes every row marked as edited to CDN.Towary_JK under its product code: the product's row
     ' is updated, or inserted when it has none yet.
-    Sub Zaspisz_zmiany()
+    Sub Zapisz_zmiany()
         Dim pola() As String = {"GW", "NW", "KARTON_ILOSC_DUZY", "KARTON_ILOSC_MALY", "ROZMIAR", "OBJ_POD_BIUSTEM", "PLEC", _
                                 "DZIANINA", "KRAJ_POCHODZENIA", "SKLAD_DZIANINY", "OPAK_JEDNOSTKOWE", "KARTON_H", "KARTON_W", _
                                 "KARTON_D", "KARTON_OBJ_M3", "KARTON_TARA", "OPIS_NALEPKA"}
