@@ -4,8 +4,8 @@ Imports Xunit
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' The jobs against the database that stubs/baza.sh loads: the form as the program shows it, or the
-' program itself, started with mono and worked with xdotool.
+' What a user does, against the database that stubs/baza.sh loads: through the form as the program
+' shows it, or through the program itself, started with mono and worked with xdotool.
 Public Class Testy
     Implements IDisposable
 
